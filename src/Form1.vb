@@ -65,7 +65,7 @@ Public Class Form1
     ''' <summary>
     ''' False gives Tahoma 8.25; True gives Tahoma 12.
     ''' </summary>
-    Function fuentes(prvBlnClickDerecho As Boolean) As Font
+    Function fuentes(prvBlnGrande As Boolean) As Font
 
         Dim ItemNegrita As Boolean = False
         Dim ItemCursiva As Boolean = False
@@ -76,7 +76,7 @@ Public Class Form1
 
         'Asignar fuentes iguales a VB6
 
-        If prvBlnClickDerecho = False Then
+        If prvBlnGrande = False Then
 
             ' All four flags are False, so every IIf yields Regular and the style is Regular. If
             ' Bold (1) and Italic (2) were set, the Or would give 3.
