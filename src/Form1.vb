@@ -105,13 +105,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim prvLngAlto As Integer = 16
+        Dim prvLngAlto As Integer = 22
 
         asignarDatasource(C1FlexGrid2)
 
         C1FlexGrid2.Font = fuentes(True)
-        ' The 16 set above is replaced, so the larger font always gets a height of 22.
-        prvLngAlto = 22
 
         For i = 0 To C1FlexGrid2.Rows.Count - 1
             C1FlexGrid2.Rows(i).HeightDisplay = prvLngAlto
