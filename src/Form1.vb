@@ -86,11 +86,10 @@ Public Class Form1
                                                   CInt(IIf(ItemSubrayado, FontStyle.Underline, FontStyle.Regular)), FontStyle))
         Else
 
-            Dim prvSngTamano As Single = 12
-            prvNewFont = New Font("Tahoma", prvSngTamano, CType(CInt(IIf(ItemNegrita, FontStyle.Bold, FontStyle.Regular)) Or
-                                                          CInt(IIf(ItemCursiva, FontStyle.Italic, FontStyle.Regular)) Or
-                                                          CInt(IIf(ItemTachado, FontStyle.Strikeout, FontStyle.Regular)) Or
-                                                          CInt(IIf(ItemSubrayado, FontStyle.Underline, FontStyle.Regular)), FontStyle))
+            prvNewFont = New Font("Tahoma", 12.0!, CType(CInt(IIf(ItemNegrita, FontStyle.Bold, FontStyle.Regular)) Or
+                                                  CInt(IIf(ItemCursiva, FontStyle.Italic, FontStyle.Regular)) Or
+                                                  CInt(IIf(ItemTachado, FontStyle.Strikeout, FontStyle.Regular)) Or
+                                                  CInt(IIf(ItemSubrayado, FontStyle.Underline, FontStyle.Regular)), FontStyle))
         End If
 
         Return prvNewFont
