@@ -35,10 +35,7 @@ Public Class C1FlexGrid
     ''' <summary>
     ''' Nothing unbinds; a DataTable gives one row a table row and one column a table column.
     ''' </summary>
-    Public Property DataSource As Object
-        Get
-            Return prvObjDatos
-        End Get
+    Public WriteOnly Property DataSource As Object
         Set(value As Object)
             prvObjDatos = value
             Dim prvTabla As DataTable = TryCast(value, DataTable)
